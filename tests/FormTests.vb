@@ -3,10 +3,10 @@ Public Class FormTests
     Implements IDisposable
 
     Private Const Site As String = "https://attendance.example/"
-    Private ReadOnly F As WindowsApplication1.My.MyProject.MyForms = WindowsApplication1.My.MyProject.Forms
+    Private ReadOnly Forms As WindowsApplication1.My.MyProject.MyForms = WindowsApplication1.My.MyProject.Forms
 
     ' The names of the open forms, in order.
-    Private Function Open() As String
+    Private Function OpenFormNames() As String
         Return String.Join(" ", From form In Application.OpenForms.Cast(Of Form)() Order By form.Name Select form.Name)
     End Function
 
@@ -22,39 +22,39 @@ Public Class FormTests
 
     <Fact>
     Public Sub Form1StandsBottomRightAndShowsTheClock()
-        F.Form1.Show()
-        Assert.Equal(Screen.PrimaryScreen.Bounds.Width - F.Form1.Width, F.Form1.Left)
-        Assert.Equal(Screen.PrimaryScreen.Bounds.Height - F.Form1.Height, F.Form1.Top)
+        Forms.Form1.Show()
+        Assert.Equal(Screen.PrimaryScreen.Bounds.Width - Forms.Form1.Width, Forms.Form1.Left)
+        Assert.Equal(Screen.PrimaryScreen.Bounds.Height - Forms.Form1.Height, Forms.Form1.Top)
         For i = 1 To 50
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Next
-        Assert.Matches("^\d{1,2}:\d\d:\d\d$", F.Form1.Label1.Text)
+        Assert.Matches("^\d{1,2}:\d\d:\d\d$", Forms.Form1.Label1.Text)
     End Sub
 
     <Fact>
     Public Sub EachStepButtonShowsItsFormAndClosesTheOtherThree()
-        F.Form1.Show()
-        Dim cases = {(F.Form1.Button1, "Form2", "finger/finger_ho/get_data.php"),
-                     (F.Form1.Button2, "Form3", "finger/finger_ho/send_data.php"),
-                     (F.Form1.Button3, "Form4", "finger/finger_ho/hitung.php"),
-                     (F.Form1.Button4, "Form5", "finger/finger_klinik/hitung.php")}
+        Forms.Form1.Show()
+        Dim cases = {(Forms.Form1.Button1, "Form2", "finger/finger_ho/get_data.php"),
+                     (Forms.Form1.Button2, "Form3", "finger/finger_ho/send_data.php"),
+                     (Forms.Form1.Button3, "Form4", "finger/finger_ho/hitung.php"),
+                     (Forms.Form1.Button4, "Form5", "finger/finger_klinik/hitung.php")}
         For Each c In cases
-            F.Form2.Show() : F.Form3.Show() : F.Form4.Show() : F.Form5.Show()
+            Forms.Form2.Show() : Forms.Form3.Show() : Forms.Form4.Show() : Forms.Form5.Show()
             c.Item1.PerformClick()
-            Assert.Equal("Form1 " & c.Item2, Open())
+            Assert.Equal("Form1 " & c.Item2, OpenFormNames())
             Assert.Equal(Site & c.Item3, Address(c.Item2))
         Next
     End Sub
 
     <Fact>
     Public Sub GetPaketShowsForm6AndSendPaketSwapsItForForm7()
-        F.Form1.Show()
-        F.Form1.Button5.PerformClick()
-        Assert.Equal("Form1 Form6", Open())
+        Forms.Form1.Show()
+        Forms.Form1.Button5.PerformClick()
+        Assert.Equal("Form1 Form6", OpenFormNames())
         Assert.Equal(Site & "paket/get_paket.php", Address("Form6"))
-        F.Form1.Button6.PerformClick()
-        Assert.Equal("Form1 Form7", Open())
+        Forms.Form1.Button6.PerformClick()
+        Assert.Equal("Form1 Form7", OpenFormNames())
         Assert.Equal(Site & "paket/send_paket.php", Address("Form7"))
     End Sub
 
@@ -63,15 +63,15 @@ Public Class FormTests
     Public Sub TheTimerRunsTheAttendanceAndPaketSchedules()
         Dim clock = Environment.GetEnvironmentVariable("FAKETIME_TIMESTAMP_FILE")
         Dim tick = GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        F.Form1.Show()
+        Forms.Form1.Show()
         Try
             For Each s In {"10:00:00 Form2", "10:00:01 Form2", "10:15:00 Form3", "10:35:00 Form4", "10:50:00 Form5",
                            "11:10:00 Form8", "11:25:00", "11:27:00 Form6", "11:42:00 Form7", "11:57:00"}
                 Dim time = s.Split(" "c)(0)
                 IO.File.WriteAllText(clock, "2026-12-16 " & time)
-                tick.Invoke(F.Form1.Timer1, {EventArgs.Empty})
-                Assert.Equal(time, F.Form1.Label1.Text)
-                Assert.Equal(("Form1 " & Mid(s, 10)).Trim(), Open())
+                tick.Invoke(Forms.Form1.Timer1, {EventArgs.Empty})
+                Assert.Equal(time, Forms.Form1.Label1.Text)
+                Assert.Equal(("Form1 " & Mid(s, 10)).Trim(), OpenFormNames())
                 If time = "11:10:00" Then Assert.Equal(Site & "finger/finger_klinik/send_data.php", Address("Form8"))
             Next
         Finally
